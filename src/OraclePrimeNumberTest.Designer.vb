@@ -132,7 +132,7 @@ Partial Class OraclePrimeNumberTest
         '
         Me.Locaｌ_Label.Location = New System.Drawing.Point(10, 170)
         Me.Locaｌ_Label.Name = "Locaｌ_Label"
-        Me.Locaｌ_Label.Size = New System.Drawing.Size(88, 11)
+        Me.Locaｌ_Label.Size = New System.Drawing.Size(88, 13)
         Me.Locaｌ_Label.TabIndex = 11
         Me.Locaｌ_Label.Text = "ローカル実行"
         Me.Locaｌ_Label.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -141,7 +141,7 @@ Partial Class OraclePrimeNumberTest
         '
         Me.Remote_Label.Location = New System.Drawing.Point(102, 170)
         Me.Remote_Label.Name = "Remote_Label"
-        Me.Remote_Label.Size = New System.Drawing.Size(88, 11)
+        Me.Remote_Label.Size = New System.Drawing.Size(88, 13)
         Me.Remote_Label.TabIndex = 13
         Me.Remote_Label.Text = "リモート実行"
         Me.Remote_Label.TextAlign = System.Drawing.ContentAlignment.MiddleRight
