@@ -102,8 +102,8 @@ Public Class OraclePrimeNumberTest
             command.CommandType = CommandType.Text
             command.Connection = cn
 
-            ' The query's result is never read; only elapsed time is shown.
-            command.ExecuteNonQuery()
+            ' The row is fetched so that the function runs; only elapsed time is shown.
+            command.ExecuteScalar()
 
             command.Dispose()
 

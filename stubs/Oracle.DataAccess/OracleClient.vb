@@ -38,13 +38,13 @@ Public Class OracleCommand
 
     Public Property Connection As OracleConnection
 
-    Public Function ExecuteNonQuery() As Integer
+    Public Function ExecuteScalar() As Object
 
         command.CommandText = CommandText
         command.CommandType = CommandType
         command.Connection = Connection.Connection
 
-        Return command.ExecuteNonQuery()
+        Return command.ExecuteScalar()
 
     End Function
 
