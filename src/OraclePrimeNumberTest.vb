@@ -14,6 +14,9 @@ Public Class OraclePrimeNumberTest
     ''' </summary>
     Private Sub Connection_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Connection_Button.Click
 
+        ' --> 接続中ならクローズ
+        cn.Close()
+
         ' --> 基本情報 - 任意情報を設定
         cn.ConnectionString = "Data Source=" & Server_TextBox.Text.Trim & _
                               ";User Id=" & User_TextBox.Text.Trim & _

@@ -22,6 +22,10 @@ Public Class OracleConnection
 
     End Sub
 
+    Public Sub Close()
+        Connection.Close()
+    End Sub
+
 End Class
 
 ''' <summary>
