@@ -8,6 +8,9 @@ Partial Class OraclePrimeNumberTest
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        If disposing Then
+            cn.Close()
+        End If
         MyBase.Dispose(disposing)
     End Sub
 
