@@ -34,7 +34,7 @@ Public Class OraclePrimeNumberTest
     ''' <summary>
     ''' ローカルボタンイベント
     ''' </summary>
-    Private Sub Sql_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Locaｌ_Button.Click
+    Private Sub Local_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Locaｌ_Button.Click
 
         Dim st, ed As DateTime '開始、終了時間
         Dim sieve(0) As Boolean
@@ -90,7 +90,7 @@ Public Class OraclePrimeNumberTest
     ''' <summary>
     ''' リモートボタンイベント
     ''' </summary>
-    Private Sub dotNet_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Remote_Button.Click
+    Private Sub Remote_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Remote_Button.Click
 
         Dim st, ed As DateTime '開始、終了時間
 
