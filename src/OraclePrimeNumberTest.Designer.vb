@@ -30,9 +30,9 @@ Partial Class OraclePrimeNumberTest
         Me.Password_Label = New System.Windows.Forms.Label()
         Me.User_TextBox = New System.Windows.Forms.TextBox()
         Me.User_Label = New System.Windows.Forms.Label()
-        Me.Locaｌ_Button = New System.Windows.Forms.Button()
+        Me.Local_Button = New System.Windows.Forms.Button()
         Me.Remote_Button = New System.Windows.Forms.Button()
-        Me.Locaｌ_Label = New System.Windows.Forms.Label()
+        Me.Local_Label = New System.Windows.Forms.Label()
         Me.Remote_Label = New System.Windows.Forms.Label()
         Me.Connection_GroupBox.SuspendLayout()
         Me.SuspendLayout()
@@ -111,15 +111,15 @@ Partial Class OraclePrimeNumberTest
         Me.User_Label.TabIndex = 0
         Me.User_Label.Text = "User:"
         '
-        'Locaｌ_Button
+        'Local_Button
         '
-        Me.Locaｌ_Button.Enabled = False
-        Me.Locaｌ_Button.Location = New System.Drawing.Point(12, 144)
-        Me.Locaｌ_Button.Name = "Locaｌ_Button"
-        Me.Locaｌ_Button.Size = New System.Drawing.Size(86, 23)
-        Me.Locaｌ_Button.TabIndex = 8
-        Me.Locaｌ_Button.Text = "ローカル実行"
-        Me.Locaｌ_Button.UseVisualStyleBackColor = True
+        Me.Local_Button.Enabled = False
+        Me.Local_Button.Location = New System.Drawing.Point(12, 144)
+        Me.Local_Button.Name = "Local_Button"
+        Me.Local_Button.Size = New System.Drawing.Size(86, 23)
+        Me.Local_Button.TabIndex = 8
+        Me.Local_Button.Text = "ローカル実行"
+        Me.Local_Button.UseVisualStyleBackColor = True
         '
         'Remote_Button
         '
@@ -131,14 +131,14 @@ Partial Class OraclePrimeNumberTest
         Me.Remote_Button.Text = "リモート実行"
         Me.Remote_Button.UseVisualStyleBackColor = True
         '
-        'Locaｌ_Label
+        'Local_Label
         '
-        Me.Locaｌ_Label.Location = New System.Drawing.Point(10, 170)
-        Me.Locaｌ_Label.Name = "Locaｌ_Label"
-        Me.Locaｌ_Label.Size = New System.Drawing.Size(88, 13)
-        Me.Locaｌ_Label.TabIndex = 11
-        Me.Locaｌ_Label.Text = "ローカル実行"
-        Me.Locaｌ_Label.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Local_Label.Location = New System.Drawing.Point(10, 170)
+        Me.Local_Label.Name = "Local_Label"
+        Me.Local_Label.Size = New System.Drawing.Size(88, 13)
+        Me.Local_Label.TabIndex = 11
+        Me.Local_Label.Text = "ローカル実行"
+        Me.Local_Label.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Remote_Label
         '
@@ -155,9 +155,9 @@ Partial Class OraclePrimeNumberTest
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(292, 192)
         Me.Controls.Add(Me.Remote_Label)
-        Me.Controls.Add(Me.Locaｌ_Label)
+        Me.Controls.Add(Me.Local_Label)
         Me.Controls.Add(Me.Remote_Button)
-        Me.Controls.Add(Me.Locaｌ_Button)
+        Me.Controls.Add(Me.Local_Button)
         Me.Controls.Add(Me.Connection_GroupBox)
         Me.Name = "OraclePrimeNumberTest"
         Me.Text = "OraclePrimeNumberTest"
@@ -174,8 +174,8 @@ Partial Class OraclePrimeNumberTest
     Friend WithEvents Password_Label As System.Windows.Forms.Label
     Friend WithEvents User_TextBox As System.Windows.Forms.TextBox
     Friend WithEvents User_Label As System.Windows.Forms.Label
-    Friend WithEvents Locaｌ_Button As System.Windows.Forms.Button
+    Friend WithEvents Local_Button As System.Windows.Forms.Button
     Friend WithEvents Remote_Button As System.Windows.Forms.Button
-    Friend WithEvents Locaｌ_Label As System.Windows.Forms.Label
+    Friend WithEvents Local_Label As System.Windows.Forms.Label
     Friend WithEvents Remote_Label As System.Windows.Forms.Label
 End Class

@@ -26,7 +26,7 @@ Public Class OraclePrimeNumberTest
         cn.Open()
 
         ' Reached only if Open does not throw, so both runs need an open connection.
-        Locaｌ_Button.Enabled = True
+        Local_Button.Enabled = True
         Remote_Button.Enabled = True
 
     End Sub
@@ -34,7 +34,7 @@ Public Class OraclePrimeNumberTest
     ''' <summary>
     ''' ローカルボタンイベント
     ''' </summary>
-    Private Sub Local_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Locaｌ_Button.Click
+    Private Sub Local_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Local_Button.Click
 
         Dim st, ed As DateTime '開始、終了時間
         Dim sieve(0) As Boolean
@@ -49,7 +49,7 @@ Public Class OraclePrimeNumberTest
         ed = DateTime.Now
 
         '実行結果出力
-        Locaｌ_Label.Text = ed.Subtract(st).ToString
+        Local_Label.Text = ed.Subtract(st).ToString
 
         Me.Cursor = Cursors.Default
 

@@ -25,12 +25,12 @@ Public Class OraclePrimeNumberTestTest
     Public Sub Connect_EnablesBothRuns()
         Using form As OraclePrimeNumberTest = New OraclePrimeNumberTest
             form.Show()
-            Assert.False(Find(form, "Locaｌ_Button").Enabled)
+            Assert.False(Find(form, "Local_Button").Enabled)
             Assert.False(Find(form, "Remote_Button").Enabled)
 
             Connect(form, Password)
 
-            Assert.True(Find(form, "Locaｌ_Button").Enabled)
+            Assert.True(Find(form, "Local_Button").Enabled)
             Assert.True(Find(form, "Remote_Button").Enabled)
         End Using
     End Sub
@@ -40,7 +40,7 @@ Public Class OraclePrimeNumberTestTest
         Using form As OraclePrimeNumberTest = New OraclePrimeNumberTest
             Assert.Throws(Of MySqlException)(Sub() Connect(form, "wrong"))
 
-            Assert.False(Find(form, "Locaｌ_Button").Enabled)
+            Assert.False(Find(form, "Local_Button").Enabled)
             Assert.False(Find(form, "Remote_Button").Enabled)
         End Using
     End Sub
@@ -49,7 +49,7 @@ Public Class OraclePrimeNumberTestTest
     ''' ローカル実行、リモート実行: ボタンの下に経過時間
     ''' </summary>
     <Theory>
-    <InlineData("Locaｌ")>
+    <InlineData("Local")>
     <InlineData("Remote")>
     Public Sub Run_ShowsElapsedTime(ByVal run As String)
         Using form As OraclePrimeNumberTest = New OraclePrimeNumberTest
